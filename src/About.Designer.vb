@@ -2,13 +2,14 @@
 Partial Class About
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
+    'Form overrides dispose to clean up the component list and the hidden browser.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then Ab.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try
