@@ -9,7 +9,7 @@ Partial Class About
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
-            If disposing Then Ab.Dispose()
+            If disposing Then VideoBrowser.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

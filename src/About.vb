@@ -5,12 +5,12 @@ Imports System.Windows.Forms.WebBrowser
 ''' browser when the form closes so playback ends.
 ''' </summary>
 Public Class About
-    Dim Ab As New WebBrowser
+    Dim VideoBrowser As New WebBrowser
 
 
     Private Sub About_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Replacing the video page with an empty one is what stops playback.
-        Ab.Navigate("about:blank")
+        VideoBrowser.Navigate("about:blank")
     End Sub
 
     Private Sub UberSecret()
@@ -19,6 +19,6 @@ Public Class About
     End Sub
 
     Private Sub About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Ab.Navigate("http://www.youtube.com/watch?v=DMErNpZW5bA&autoplay=1")
+        VideoBrowser.Navigate("http://www.youtube.com/watch?v=DMErNpZW5bA&autoplay=1")
     End Sub
 End Class
